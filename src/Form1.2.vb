@@ -462,4 +462,110 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Shifts the list up by one box: TextBox1 takes TextBox2's text, and so on to TextBox99, which
+    ''' takes TextBox100's. TextBox1's old text drops out; llenar_100 then writes TextBox100.
+    ''' </summary>
+    Sub MOVER()
+        TextBox1.Text = TextBox2.Text
+        TextBox2.Text = TextBox3.Text
+        TextBox3.Text = TextBox4.Text
+        TextBox4.Text = TextBox5.Text
+        TextBox5.Text = TextBox6.Text
+        TextBox6.Text = TextBox7.Text
+        TextBox7.Text = TextBox8.Text
+        TextBox8.Text = TextBox9.Text
+        TextBox9.Text = TextBox10.Text
+        TextBox10.Text = TextBox11.Text
+        TextBox11.Text = TextBox12.Text
+        TextBox12.Text = TextBox13.Text
+        TextBox13.Text = TextBox14.Text
+        TextBox14.Text = TextBox15.Text
+        TextBox15.Text = TextBox16.Text
+        TextBox16.Text = TextBox17.Text
+        TextBox17.Text = TextBox18.Text
+        TextBox18.Text = TextBox19.Text
+        TextBox19.Text = TextBox20.Text
+        TextBox20.Text = TextBox21.Text
+        TextBox21.Text = TextBox22.Text
+        TextBox22.Text = TextBox23.Text
+        TextBox23.Text = TextBox24.Text
+        TextBox24.Text = TextBox25.Text
+        TextBox25.Text = TextBox26.Text
+        TextBox26.Text = TextBox27.Text
+        TextBox27.Text = TextBox28.Text
+        TextBox28.Text = TextBox29.Text
+        TextBox29.Text = TextBox30.Text
+        TextBox30.Text = TextBox31.Text
+        TextBox31.Text = TextBox32.Text
+        TextBox32.Text = TextBox33.Text
+        TextBox33.Text = TextBox34.Text
+        TextBox34.Text = TextBox35.Text
+        TextBox35.Text = TextBox36.Text
+        TextBox36.Text = TextBox37.Text
+        TextBox37.Text = TextBox38.Text
+        TextBox38.Text = TextBox39.Text
+        TextBox39.Text = TextBox40.Text
+        TextBox40.Text = TextBox41.Text
+        TextBox41.Text = TextBox42.Text
+        TextBox42.Text = TextBox43.Text
+        TextBox43.Text = TextBox44.Text
+        TextBox44.Text = TextBox45.Text
+        TextBox45.Text = TextBox46.Text
+        TextBox46.Text = TextBox47.Text
+        TextBox47.Text = TextBox48.Text
+        TextBox48.Text = TextBox49.Text
+        TextBox49.Text = TextBox50.Text
+        TextBox50.Text = TextBox51.Text
+        TextBox51.Text = TextBox52.Text
+        TextBox52.Text = TextBox53.Text
+        TextBox53.Text = TextBox54.Text
+        TextBox54.Text = TextBox55.Text
+        TextBox55.Text = TextBox56.Text
+        TextBox56.Text = TextBox57.Text
+        TextBox57.Text = TextBox58.Text
+        TextBox58.Text = TextBox59.Text
+        TextBox59.Text = TextBox60.Text
+        TextBox60.Text = TextBox61.Text
+        TextBox61.Text = TextBox62.Text
+        TextBox62.Text = TextBox63.Text
+        TextBox63.Text = TextBox64.Text
+        TextBox64.Text = TextBox65.Text
+        TextBox65.Text = TextBox66.Text
+        TextBox66.Text = TextBox67.Text
+        TextBox67.Text = TextBox68.Text
+        TextBox68.Text = TextBox69.Text
+        TextBox69.Text = TextBox70.Text
+        TextBox70.Text = TextBox71.Text
+        TextBox71.Text = TextBox72.Text
+        TextBox72.Text = TextBox73.Text
+        TextBox73.Text = TextBox74.Text
+        TextBox74.Text = TextBox75.Text
+        TextBox75.Text = TextBox76.Text
+        TextBox76.Text = TextBox77.Text
+        TextBox77.Text = TextBox78.Text
+        TextBox78.Text = TextBox79.Text
+        TextBox79.Text = TextBox80.Text
+        TextBox80.Text = TextBox81.Text
+        TextBox81.Text = TextBox82.Text
+        TextBox82.Text = TextBox83.Text
+        TextBox83.Text = TextBox84.Text
+        TextBox84.Text = TextBox85.Text
+        TextBox85.Text = TextBox86.Text
+        TextBox86.Text = TextBox87.Text
+        TextBox87.Text = TextBox88.Text
+        TextBox88.Text = TextBox89.Text
+        TextBox89.Text = TextBox90.Text
+        TextBox90.Text = TextBox91.Text
+        TextBox91.Text = TextBox92.Text
+        TextBox92.Text = TextBox93.Text
+        TextBox93.Text = TextBox94.Text
+        TextBox94.Text = TextBox95.Text
+        TextBox95.Text = TextBox96.Text
+        TextBox96.Text = TextBox97.Text
+        TextBox97.Text = TextBox98.Text
+        TextBox98.Text = TextBox99.Text
+        TextBox99.Text = TextBox100.Text
+    End Sub
+
 End Class

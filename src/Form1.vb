@@ -42,6 +42,29 @@ Partial Public Class Form1
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Adds to lista every arrangement of elementos(1) to elementos(total) as one string: each of
+    ''' the first n elements in turn is swapped into position n, the rest are arranged, and the
+    ''' swap is undone.
+    ''' </summary>
+    Sub Permutaciones(ByVal elementos() As String, ByVal n As Integer, ByVal total As Integer, ByVal lista As ListBox)
+        Dim i As Integer
+        Dim temp As String
+        If n = 1 Then
+            lista.Items.Add(String.Join("", elementos, 1, total))
+            Exit Sub
+        End If
+        For i = 1 To n
+            temp = elementos(i)
+            elementos(i) = elementos(n)
+            elementos(n) = temp
+            Permutaciones(elementos, n - 1, total, lista)
+            temp = elementos(i)
+            elementos(i) = elementos(n)
+            elementos(n) = temp
+        Next i
+    End Sub
 #End Region
 
     ''' <summary>
@@ -159,6 +182,26 @@ Partial Public Class Form1
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        llenar_100()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        SACAR_PERMUTAS()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        abrir_datos1()
+        D1()
+        cerrar_excel1()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        abrir_datos()
+        guardar_datos()
+        cerrar_excel()
     End Sub
 
 End Class
