@@ -39,7 +39,7 @@ Partial Public Class Form1
             ' start, so it reflects only this run.
             TextBox2.Text = ListBox1.Items.Count.ToString
         Catch ex As Exception
-
+            MsgBox("NO SE PUDIERON SACAR LAS PERMUTAS", MsgBoxStyle.Critical, "IMPOSIBLE PROCEDER")
         End Try
     End Sub
 
@@ -71,7 +71,8 @@ Partial Public Class Form1
     ''' Copies cells B3 to B102 into TextBox1 to TextBox100, where the row is the box number plus 2
     ''' (TextBox50 gets B52). The sheet in obj_hoja_datos must be set before this runs. Range.Text
     ''' returns the cell as Excel displays it, not its raw value. If an error occurs partway, the
-    ''' boxes already filled keep their new text and the rest keep their old text.
+    ''' boxes already filled keep their new text and the rest keep their old text, and a message
+    ''' says that the data could not be read.
     ''' </summary>
     Sub D1()
         Try
@@ -180,7 +181,7 @@ Partial Public Class Form1
             TextBox100.Text = obj_hoja_datos.Range("B102").Text
 
         Catch ex As Exception
-
+            MsgBox("NO SE PUDIERON LEER LOS DATOS DEL ARCHIVO", MsgBoxStyle.Critical, "IMPOSIBLE LEER LOS DATOS")
         End Try
     End Sub
 

@@ -24,6 +24,8 @@ Module sentecias
             End With
         Catch ex As Exception
             MsgBox("NO SE ENCONTRO EL ARCHIBO", MsgBoxStyle.Critical, "IMPOSIBLE PROCEDER")
+            ' Ends the hidden instance started above, which would otherwise keep running.
+            If obj_excel IsNot Nothing Then obj_excel.quit()
         End Try
     End Sub
     ''' <summary>
@@ -41,6 +43,8 @@ Module sentecias
             End With
         Catch ex As Exception
             MsgBox("NO SE ENCONTRO EL ARCHIBO", MsgBoxStyle.Critical, "IMPOSIBLE PROCEDER")
+            ' Ends the hidden instance started above, which would otherwise keep running.
+            If obj_excel IsNot Nothing Then obj_excel.quit()
         End Try
     End Sub
     'PROCEMIENTO 1.1.3 PARA CERRAR DATOS_EXCEL 
@@ -57,6 +61,11 @@ Module sentecias
             End With
         Catch ex As Exception
             MsgBox("EL ARCHIVO NO SE PUEDE CERRAR PORQUE NO ES EL ARCHIVO ACTIVO O YA FUE CERRADO PREVIAMENTE", MsgBoxStyle.Information, "IMPOSOBLE CERRAR EL ARCHIVO ARCHIVO")
+            ' A failed save leaves the workbook open: it is closed unsaved and the instance ended.
+            If obj_excel IsNot Nothing AndAlso obj_excel.activeworkbook IsNot Nothing Then
+                obj_excel.activeworkbook.close(False)
+                obj_excel.quit()
+            End If
         End Try
     End Sub
     ''' <summary>
@@ -71,6 +80,11 @@ Module sentecias
             End With
         Catch ex As Exception
             MsgBox("EL ARCHIVO NO SE PUEDE CERRAR HAY OTRO ABIERTO CIERRELO Y VUELVA A INTENTARLO", MsgBoxStyle.Information, "IMPOSIBLE CERRAR EL ARCHIVO")
+            ' A failed save leaves the workbook open: it is closed unsaved and the instance ended.
+            If obj_excel IsNot Nothing AndAlso obj_excel.activeworkbook IsNot Nothing Then
+                obj_excel.activeworkbook.close(False)
+                obj_excel.quit()
+            End If
         End Try
     End Sub
     Sub guardar_datos()

@@ -57,7 +57,8 @@ Public Class Workbook
         libro.Save()
     End Sub
 
-    Public Sub Close()
+    ''' <summary>Never saves: the program calls Save first, or passes False after a failed save.</summary>
+    Public Sub Close(Optional ByVal guardar As Boolean = False)
         libro.Dispose()
         excel.ActiveWorkbook = Nothing
     End Sub
