@@ -79,7 +79,6 @@ Partial Public Class Form1
             ' TextBox1 and TextBox2 are also the permutation input and count boxes, so loading the
             ' sheet replaces both.
             TextBox1.Text = obj_hoja_datos.Range("B3").Text
-            TextBox1.Text = obj_hoja_datos.Range("B3").Text
             TextBox2.Text = obj_hoja_datos.Range("B4").Text
             TextBox3.Text = obj_hoja_datos.Range("B5").Text
             TextBox4.Text = obj_hoja_datos.Range("B6").Text
